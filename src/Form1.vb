@@ -7,7 +7,7 @@ Public Class Form1
     ''' <summary>
     ''' Phase of the circling in radians, advanced by 0.1 per tick.
     ''' </summary>
-    Private By As Double = 0
+    Private Angle As Double = 0
     ''' <summary>
     ''' Edge length in pixels of the large moving icons; the small rows use half.
     ''' </summary>
@@ -187,7 +187,7 @@ Public Class Form1
 
         Dim I As Long
 
-        ' A negative StopMove pauses the animation. By and Xmag are not advanced, so it resumes
+        ' A negative StopMove pauses the animation. Angle and Xmag are not advanced, so it resumes
         ' where it stopped.
         If StopMove < 0 Then
             Exit Sub
@@ -195,14 +195,14 @@ Public Class Form1
 
         ' X swings from -400 to 400 around each icon's base column. Y moves at most one pixel, so
         ' the row stays level; raising the 1 turns the path into an ellipse.
-        Dim X As Double = (Math.Sin((By)) * 400)
-        Dim Y As Double = (Math.Cos((By)) * 1)
+        Dim X As Double = (Math.Sin((Angle)) * 400)
+        Dim Y As Double = (Math.Cos((Angle)) * 1)
 
-        ' Sin(By) is positive from 0 to about 3.14, so the icons go behind the others on that half
+        ' Sin(Angle) is positive from 0 to about 3.14, so the icons go behind the others on that half
         ' and in front on the other, which gives the circling its depth. Values between the two
         ' ranges, including 0 on the first tick and drift from summing 0.1, match neither case and
         ' leave the z-order as it was.
-        Select Case By
+        Select Case Angle
             Case 0.1 To 3
                 PictureBox_Photo.SendToBack()
                 PictureBox_Word.SendToBack()
@@ -278,10 +278,10 @@ Public Class Form1
         Next I
 
         ' 6.2 is just under two pi, so each pass covers close to one full turn before restarting.
-        If By > 6.2 Then
-            By = 0.1
+        If Angle > 6.2 Then
+            Angle = 0.1
         Else
-            By = By + 0.1
+            Angle = Angle + 0.1
         End If
 
         ' Xmag steps by 5 from 5 and turns round only on exactly 150 or 0. Start value and factor

@@ -45,7 +45,7 @@ Public Class Form1Tests
     Public Sub TicksCircleTheRowsAroundTheCentreAndPulseTheirSize()
         Using form = ShownForm()
             Raise(form.Timer1, "OnTick", EventArgs.Empty)
-            ' First tick: By = 0, so X = 0 and Y = Cos(0) = 1; Xmag is still 5.
+            ' First tick: Angle = 0, so X = 0 and Y = Cos(0) = 1; Xmag is still 5.
             Assert.Equal(New Rectangle(600, 501, 5, 5), form.PictureBox_Photo.Bounds)
             Assert.Equal(New Point(400, 501), form.PictureBox_Word.Location)
             Assert.Equal(New Point(800, 501), form.PictureBox_Access.Location)
@@ -53,7 +53,7 @@ Public Class Form1Tests
             Assert.Equal(New Point(500, 301), form.PictureBox_Explorer2.Location)
 
             Raise(form.Timer1, "OnTick", EventArgs.Empty)
-            ' By = 0.1 lies on the back half of the circle.
+            ' Angle = 0.1 lies on the back half of the circle.
             Assert.Equal(CInt(600 + Math.Sin(0.1) * 400), form.PictureBox_Photo.Left)
             Assert.Equal(New Size(10, 10), form.PictureBox_Photo.Size)
             Assert.Equal(form.Controls.Count - 1, form.Controls.GetChildIndex(form.PictureBox_Access))
