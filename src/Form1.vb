@@ -195,8 +195,8 @@ Public Class Form1
 
         ' X swings from -400 to 400 around each icon's base column. Y moves at most one pixel, so
         ' the row stays level; raising the 1 turns the path into an ellipse.
-        Dim X As Double = (Math.Sin((Angle)) * 400)
-        Dim Y As Double = (Math.Cos((Angle)) * 1)
+        Dim X As Double = Math.Sin(Angle) * 400
+        Dim Y As Double = Math.Cos(Angle) * 1
 
         ' Sin(Angle) is positive from 0 to about 3.14, so the icons go behind the others on that half
         ' and in front on the other, which gives the circling its depth. Values between the two
